@@ -11,9 +11,9 @@ Public Class Form1
             Exit Sub
         End If
 
+        params = True
         Form2.Show()
         Form2.Refresh()
-        params = True
     End Sub
 
     Public Function Fun_params() As Boolean
@@ -26,9 +26,9 @@ Public Class Form1
             Exit Sub
         End If
 
+        params = False
         Form2.Show()
         Form2.Refresh()
-        params = False
     End Sub
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
