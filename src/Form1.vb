@@ -38,6 +38,7 @@ Public Class Form1
         ' params stays False until Button1 is clicked, so the two-point path runs by default.
         If Fun_params() = True Then
             ' CInt rounds decimal entries and throws on empty text.
+            teta = CInt(TBteta.Text)
             suma = CInt(TBw1.Text) * CInt(TBwspX.Text) + CInt(TBw2.Text) * CInt(TBwspY.Text) - teta
         Else
             x1 = CInt(TBx1.Text)
