@@ -3,7 +3,6 @@ Public Class ActivationTests
 
     Public Sub New()
         Form1.TBw1.Text = "5" : Form1.TBw2.Text = "1" : Form1.TBteta.Text = "-2"
-        Form1.TBprzedX.Text = "10" : Form1.TBprzedY.Text = "10"
         Form1.TBwspX.Text = "0" : Form1.TBwspY.Text = "-1"
         Form1.RBuni.Checked = True : Form1.RBdys.Checked = True
         Form1.Show()

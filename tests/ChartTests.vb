@@ -9,7 +9,6 @@ Public Class ChartTests
     Public Sub New()
         Form1.TBw1.Text = "5" : Form1.TBw2.Text = "1" : Form1.TBteta.Text = "-2"
         Form1.TBx1.Text = "0" : Form1.TBy1.Text = "-3" : Form1.TBx2.Text = "1" : Form1.TBy2.Text = "-2"
-        Form1.TBprzedX.Text = "10" : Form1.TBprzedY.Text = "10"
         Form1.RBliniowy.Checked = True
         Form1.Show()
         Form2.Size = New Size(300, 300)
