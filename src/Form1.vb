@@ -46,10 +46,10 @@ Public Class Form1
             x2 = CInt(TBx2.Text)
             y2 = CInt(TBy2.Text)
 
-            ' Equal x values would divide by zero below, so a vertical line uses only the y term.
+            ' Equal x values would divide by zero below, so a vertical line uses only the x term.
             If x1 = x2 Then
                 Dim ai As Single = -(y2 - y1)
-                suma = ai * CInt(TBwspY.Text) - 0
+                suma = ai * (CInt(TBwspX.Text) - x1)
             Else
                 Dim a As Double
                 Dim b As Single
@@ -58,8 +58,9 @@ Public Class Form1
                 ' a = -5.
                 a = Format((y2 - y1) / (x2 - x1), "00.00")
                 Dim c As Single = -(y2 - y1)
+                w1 = c : w2 = x2 - x1
                 b = w1 * x1 + w2 * y1
-                suma = a * CInt(TBwspX.Text) + c * CInt(TBwspY.Text) - b
+                suma = w1 * CInt(TBwspX.Text) + w2 * CInt(TBwspY.Text) - b
             End If
 
         End If

@@ -35,11 +35,11 @@ Public Class ActivationTests
         Assert.Equal(expected, CDbl(Value(Form1.Button1)), 9)
     End Sub
 
-    ' Read through the unipolar sigmoid, the sum of the two points is (slope)*x - (y2 - y1)*y,
-    ' and -(y2 - y1)*y when p1 and p2 share their X.
+    ' Read through the unipolar sigmoid, the sum of the two points is
+    ' -(y2 - y1)*(x - x1) + (x2 - x1)*(y - y1), positive where the chart's normal vector points.
     <Theory>
-    <InlineData("0", "2", "-1", "7", "1", "-2", 5)>
-    <InlineData("2", "1", "2", "4", "3", "-1", 3)>
+    <InlineData("0", "2", "-1", "7", "1", "-2", -1)>
+    <InlineData("2", "1", "2", "4", "3", "-1", -3)>
     Public Sub ValueOfTwoPoints(x1 As String, y1 As String, x2 As String, y2 As String, x As String, y As String, sum As Double)
         Form1.TBx1.Text = x1 : Form1.TBy1.Text = y1 : Form1.TBx2.Text = x2 : Form1.TBy2.Text = y2
         Form1.TBwspX.Text = x : Form1.TBwspY.Text = y
