@@ -94,8 +94,8 @@ Public Class Form2
         height = fun_h()
         i = 0
 
-        ' skokX must be positive; with 0 the loop never ends.
-        While i <= ilX
+        ' Ticks are drawn only for a positive skokX; with 0 the loop would never end.
+        While skokX > 0 And i <= ilX
             g.DrawLine(Pens.Black, width * i / ilX, height / 2 - 5, width * i / ilX, height / 2 + 5)
             g.DrawString("" & i - (ilX / 2), Font, Brushes.Black, width * i / ilX, height / 2 + 5)
             i += skokX
@@ -116,7 +116,7 @@ Public Class Form2
         height = fun_h()
         i = 0
 
-        While i <= ilY
+        While skokY > 0 And i <= ilY
             g.DrawLine(Pens.Black, width / 2 - 5, height * i / ilY, width / 2 + 5, height * i / ilY)
             ' Labels are negated because screen Y grows downward, so the top tick shows +ilY / 2.
             g.DrawString("" & -(i - (ilY / 2)), Font, Brushes.Black, width / 2 + 5, height * i / ilY)
@@ -150,18 +150,18 @@ Public Class Form2
         g.DrawString(w1 & "x+" & w2 & "y=" & teta, Font, Brushes.Green, w / 2, h - h / 7)
 
         Dim x1, x2, y1, y2, xn As Single
-        ' With w2 = 0 the line is vertical at x = -teta / w1.
+        ' With w2 = 0 the line is vertical at x = teta / w1.
         If w2 = 0 Then ' rysowanie prostej pionowej
-            xn = CDbl(Format(-teta / w1, "00.00"))
+            xn = CDbl(Format(teta / w1, "00.00"))
             g.DrawLine(Pens.Red, w / 2 + xn * skalaX, 0, w / 2 + xn * skalaX, h)
         Else
             ' The segment spans the whole X axis, from -ilX / 2 to ilX / 2.
             x1 = -ilX / 2
             x2 = ilX / 2
-            ' Format rounds to two decimals before scaling, e.g. w1 = 1, w2 = 3, teta = 1, x1 = -5
+            ' Format rounds to two decimals before scaling, e.g. w1 = 1, w2 = 3, teta = -1, x1 = -5
             ' gives 1.33.
-            y1 = Format((-w1 * x1 - teta) / w2, "00.00") * skalaY
-            y2 = Format((-w1 * x2 - teta) / w2, "00.00") * skalaY
+            y1 = Format((-w1 * x1 + teta) / w2, "00.00") * skalaY
+            y2 = Format((-w1 * x2 + teta) / w2, "00.00") * skalaY
             g.DrawLine(Pens.Red, w / 2 + (x1 * skalaX), h / 2 - y1, ((w / 2) + (x2 * skalaX)), h / 2 - y2)
         End If
 
@@ -177,7 +177,7 @@ Public Class Form2
         Dim x, y, xn As Single
 
         If w2 = 0 Then
-            xn = CDbl(Format(-teta / w1, "00.00"))
+            xn = CDbl(Format(teta / w1, "00.00"))
             Dim _y1 As Single = -ilY / 2
             Dim _y2 As Single = ilY / 2
             y = _y1
@@ -191,7 +191,7 @@ Public Class Form2
             ' One dot per whole X unit, so steep lines appear as sparse dots.
             While x <= (ilX / 2)
 
-                y = CDbl(Format((-w1 * x - teta) / w2, "00.00"))
+                y = CDbl(Format((-w1 * x + teta) / w2, "00.00"))
                 PunktWk(x, y)
 
                 x += 1
@@ -265,7 +265,7 @@ Public Class Form2
         Else
             Dim dx As Single = x1 - x2
             Dim dy As Single = y1 - y2
-            g.DrawLine(Pens.Blue, w / 2 + x1 * skalaX, h / 2 - y1 * skalaY, w / 2 + dy * skalaX, h / 2 + dx * skalaY)
+            g.DrawLine(Pens.Blue, w / 2 + x1 * skalaX, h / 2 - y1 * skalaY, w / 2 + (x1 + dy) * skalaX, h / 2 - (y1 - dx) * skalaY)
         End If
     End Sub
 
@@ -281,14 +281,14 @@ Public Class Form2
 
         If w2 <> 0 Then 'równanie liniowe, nie prosta pionowa
 
-            ' The start point sits at screen offset teta / w2, i.e. at math point (0, -teta / w2)
+            ' The start point sits at screen offset -teta / w2, i.e. at math point (0, teta / w2)
             ' on the Y axis.
-            teta = teta / w2 * jm
+            teta = -teta / w2 * jm
             ' The segment's offset is (w1, w2), the line's normal, e.g. w1 = 1, w2 = 2, teta = 4
-            ' draws from (0, -2) to (1, 0).
+            ' draws from (0, 2) to (1, 4).
             g.DrawLine(Pens.Blue, width / 2, height / 2 + (teta), width / 2 + w1 * jn, height / 2 + teta - w2 * jm)
         Else 'Prosta pionowa 
-            Dim xn As Single = CDbl(Format(-teta / w1, "00.00"))
+            Dim xn As Single = CDbl(Format(teta / w1, "00.00"))
             ' For a vertical line the normal is drawn horizontally at y = 3, from xn to xn + w1.
             g.DrawLine(Pens.Blue, width / 2 + xn * jn, height / 2 - 3 * jm, width / 2 + (xn + w1) * jn, height / 2 - 3 * jm)
         End If
