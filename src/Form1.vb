@@ -33,7 +33,6 @@ Public Class Form1
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Dim suma As Single
-        Dim wyrazY As Single
 
         ' params stays False until Button1 is clicked, so the two-point path runs by default.
         If Fun_params() = True Then
@@ -46,19 +45,14 @@ Public Class Form1
             x2 = CInt(TBx2.Text)
             y2 = CInt(TBy2.Text)
 
-            ' Equal x values would divide by zero below, so a vertical line uses only the x term.
+            ' Equal x values give a vertical line, so only the x term counts.
             If x1 = x2 Then
                 Dim ai As Single = -(y2 - y1)
                 suma = ai * (CInt(TBwspX.Text) - x1)
             Else
-                Dim a As Double
                 Dim b As Single
 
-                ' Format rounds the slope to two decimals. Points (0,2) and (-1,7) give -05.00, so
-                ' a = -5.
-                a = Format((y2 - y1) / (x2 - x1), "00.00")
-                Dim c As Single = -(y2 - y1)
-                w1 = c : w2 = x2 - x1
+                w1 = -(y2 - y1) : w2 = x2 - x1
                 b = w1 * x1 + w2 * y1
                 suma = w1 * CInt(TBwspX.Text) + w2 * CInt(TBwspY.Text) - b
             End If
