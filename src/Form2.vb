@@ -248,17 +248,9 @@ Public Class Form2
     End Sub
 
     Private Sub Wektor(ByVal x1 As Single, ByVal y1 As Single, ByVal x2 As Single, ByVal y2 As Single)
-        Dim a, b, a1 As Single
-        Dim tmp As Double = Nothing
-
         g = CreateGraphics()
 
         InitSkala()
-
-        tmp = Format(tmp, "00.00")
-        a = tmp * 100
-        b = -(y2 - y1)
-        a1 = -(tmp * x1 + b * y1)
 
         If x1 = x2 Then
             g.DrawLine(Pens.Blue, w / 2 + x1 * skalaX, h / 2 - 3 * skalaY, w / 2 + (x1 + (y1 - y2)) * skalaX, h / 2 - 3 * skalaY)
